@@ -74,4 +74,18 @@ Module Mod1_StartUp
         Return startChecks()
     End Function
 
+    ''' <summary>
+    ''' True when a file or a folder stands at the path.
+    ''' </summary>
+    Public Function FileFolderExists(ByVal path As String) As Boolean
+        Return File.Exists(path) OrElse Directory.Exists(path)
+    End Function
+
+    ''' <summary>
+    ''' True when the product file holds nothing.
+    ''' </summary>
+    Public Function IsFileEmpty(ByVal path As String) As Boolean
+        Return New FileInfo(path).Length = 0
+    End Function
+
 End Module
