@@ -5,11 +5,11 @@ Public Class AddStockForm
     End Sub
 
     Private Sub Btn_Finished_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Finished.Click
-        ' Re-enables stock adding on the main screen and rebuilds it on the Drinks page before
+        ' Re-enables stock adding on the main screen and rebuilds the page it shows before
         ' this window closes.
         My.Forms.MainScreen.CanAddStock = True
         SetupMainArray()
-        SetUpMainPage("Drinks")
+        SetUpMainPage(My.Forms.MainScreen.PageRequest)
         Me.Close()
     End Sub
 
