@@ -102,10 +102,10 @@ Module Mod2_MainPage
                 ' DoEvents lets queued events, including further button presses, run between
                 ' iterations.
                 Application.DoEvents()
-                If dArray(i).ProductID = PageRequestID(tType) Then
-                    MainArray(PageRequestID(tType) - 1).Text = dArray(i).title
-                    UpdatePriceColumn(PageRequestID(tType) - 1, dArray(i).Price)
-                    UpdateStockColumn(PageRequestID(tType) - 1, dArray(i).InStock)
+                If dArray(i).ProductID >= PageRequestID(tType) And dArray(i).ProductID <= PageRequestID(tType) + 14 Then
+                    MainArray(dArray(i).ProductID - PageRequestID(tType)).Text = dArray(i).title
+                    UpdatePriceColumn(dArray(i).ProductID - PageRequestID(tType) + 30, dArray(i).Price)
+                    UpdateStockColumn(dArray(i).ProductID - PageRequestID(tType), dArray(i).InStock)
                 End If
             Next
             ChangeQuantity((PageRequestID(tType) - 1), 0, PageRequestID(tType) - 1)
