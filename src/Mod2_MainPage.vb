@@ -13,7 +13,7 @@ Module Mod2_MainPage
     ' This is the last category index. There is one pass per entry in ProdCat.
     Dim y As Integer = ProdCat.Length - 1
 
-    Dim ProductsPage As String = ""
+    Dim ProductsFolder As String = ""
 
     i = 0
     x = 0
@@ -30,22 +30,19 @@ Module Mod2_MainPage
 
         ' CurDir is the process's working directory, so the category folders are looked up
         ' relative to where the program was started from.
-        ProductsPage = CurDir() & "\" & MainArray(i, 0, 0)
+        ProductsFolder = CurDir() & "\" & MainArray(i, 0, 0)
 
         ' An empty file leaves that product's slots as they were. On the first load the name stays
         ' empty and the row is hidden. On a reload the previous values are kept.
-        If IsFileEmpty(ProductsPage & "\" & x & ".txt") = False Then
+        If IsFileEmpty(ProductsFolder & "\" & x & ".txt") = False Then
 
-          Dim fs = New IO.FileStream(ProductsPage & "\" & x & ".txt", IO.FileMode.Open)
+          Dim fs = New IO.FileStream(ProductsFolder & "\" & x & ".txt", IO.FileMode.Open)
           Dim sr = New IO.StreamReader(fs)
           Dim lines = New List(Of String)
 
           While sr.Peek() >= 0
             lines.Add(sr.ReadLine())
           End While
-
-          ' Line contains the text.
-          Dim srray As String() = lines.ToArray()
 
           ' Both the file stream and the reader are closed before the array is filled, so the file
           ' is not held open afterwards.
@@ -54,9 +51,9 @@ Module Mod2_MainPage
 
           ' Each file holds the name, price and stock on its first three lines, in that order. The
           ' file needs at least those three lines.
-          MainArray(i, x, 1) = srray(2) '------ amount in stock
-          MainArray(i, x, 2) = srray(0) '------ Name of product
-          MainArray(i, x, 3) = srray(1) '------ price of product
+          MainArray(i, x, 1) = lines(2) '------ amount in stock
+          MainArray(i, x, 2) = lines(0) '------ Name of product
+          MainArray(i, x, 3) = lines(1) '------ price of product
           ' Quantity and line cost always start at zero here, which is why ClearOrder can reset an
           ' order just by reloading.
           MainArray(i, x, 4) = "0"
@@ -77,34 +74,33 @@ Module Mod2_MainPage
     Dim ProductPrice As Double = 0
     Dim ProductQuantity As Integer = 0
 
-    Dim totalCost As Double = 0
-    Dim totalCost_S As Double = 0
-    Dim totalCost_A As Double = 0
-    Dim totalCost_M As Double = 0
+    Dim totalDrinks As Double = 0
+    Dim totalFood As Double = 0
+    Dim totalMisc As Double = 0
 
     ' A page name that is not recognised gives index 0, the drinks category.
-    Dim Page_ie As Integer = PageRequestID(page)
+    Dim PageID As Integer = PageRequestID(page)
 
     For i = 1 To ProdList.Length
       If i = 1 Then
         ' TryParse sets the result to zero when the text does not parse. A missing or non-numeric
         ' price or quantity therefore gives a line cost of 0 rather than an error.
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock1.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add1.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price1.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity1.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock1.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add1.Text = MainArray(PageID, i, 2)
+        MainScreen.Price1.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity1.Text = MainArray(PageID, i, 4)
         ' For example, a price of "2.50" with a quantity of "3" shows "£2.50" as the price and
         ' "£7.50" as the cost.
         MainScreen.Cost1.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
         ' The line cost is stored back into the array so the totals below can include it.
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
         ' A product with an empty name hides its whole row: stock, button, price, quantity and
         ' cost.
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock1.Visible = False
           MainScreen.Btn_Add1.Visible = False
           MainScreen.Price1.Visible = False
@@ -117,7 +113,7 @@ Module Mod2_MainPage
           MainScreen.Quantity1.Visible = True
           MainScreen.Cost1.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock1.Visible = False
           End If
 
@@ -125,7 +121,7 @@ Module Mod2_MainPage
 
         ' A stock of zero marks the add button in MistyRose, and any other value marks it
         ' LightSteelBlue. This check runs even for hidden rows, so their colour is set as well.
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add1.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add1.BackColor = Color.LightSteelBlue
@@ -133,17 +129,17 @@ Module Mod2_MainPage
       End If
 
       If i = 2 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock2.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add2.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price2.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity2.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock2.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add2.Text = MainArray(PageID, i, 2)
+        MainScreen.Price2.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity2.Text = MainArray(PageID, i, 4)
         MainScreen.Cost2.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock2.Visible = False
           MainScreen.Btn_Add2.Visible = False
           MainScreen.Price2.Visible = False
@@ -156,12 +152,12 @@ Module Mod2_MainPage
           MainScreen.Quantity2.Visible = True
           MainScreen.Cost2.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock2.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add2.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add2.BackColor = Color.LightSteelBlue
@@ -169,17 +165,17 @@ Module Mod2_MainPage
       End If
 
       If i = 3 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock3.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add3.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price3.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity3.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock3.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add3.Text = MainArray(PageID, i, 2)
+        MainScreen.Price3.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity3.Text = MainArray(PageID, i, 4)
         MainScreen.Cost3.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock3.Visible = False
           MainScreen.Btn_Add3.Visible = False
           MainScreen.Price3.Visible = False
@@ -192,12 +188,12 @@ Module Mod2_MainPage
           MainScreen.Quantity3.Visible = True
           MainScreen.Cost3.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock3.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add3.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add3.BackColor = Color.LightSteelBlue
@@ -205,17 +201,17 @@ Module Mod2_MainPage
       End If
 
       If i = 4 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock4.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add4.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price4.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity4.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock4.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add4.Text = MainArray(PageID, i, 2)
+        MainScreen.Price4.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity4.Text = MainArray(PageID, i, 4)
         MainScreen.Cost4.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock4.Visible = False
           MainScreen.Btn_Add4.Visible = False
           MainScreen.Price4.Visible = False
@@ -228,12 +224,12 @@ Module Mod2_MainPage
           MainScreen.Quantity4.Visible = True
           MainScreen.Cost4.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock4.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add4.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add4.BackColor = Color.LightSteelBlue
@@ -241,17 +237,17 @@ Module Mod2_MainPage
       End If
 
       If i = 5 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock5.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add5.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price5.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity5.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock5.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add5.Text = MainArray(PageID, i, 2)
+        MainScreen.Price5.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity5.Text = MainArray(PageID, i, 4)
         MainScreen.Cost5.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock5.Visible = False
           MainScreen.Btn_Add5.Visible = False
           MainScreen.Price5.Visible = False
@@ -264,12 +260,12 @@ Module Mod2_MainPage
           MainScreen.Quantity5.Visible = True
           MainScreen.Cost5.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock5.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add5.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add5.BackColor = Color.LightSteelBlue
@@ -277,17 +273,17 @@ Module Mod2_MainPage
       End If
 
       If i = 6 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock6.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add6.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price6.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity6.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock6.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add6.Text = MainArray(PageID, i, 2)
+        MainScreen.Price6.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity6.Text = MainArray(PageID, i, 4)
         MainScreen.Cost6.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock6.Visible = False
           MainScreen.Btn_Add6.Visible = False
           MainScreen.Price6.Visible = False
@@ -300,12 +296,12 @@ Module Mod2_MainPage
           MainScreen.Quantity6.Visible = True
           MainScreen.Cost6.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock6.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add6.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add6.BackColor = Color.LightSteelBlue
@@ -313,17 +309,17 @@ Module Mod2_MainPage
       End If
 
       If i = 7 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock7.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add7.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price7.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity7.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock7.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add7.Text = MainArray(PageID, i, 2)
+        MainScreen.Price7.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity7.Text = MainArray(PageID, i, 4)
         MainScreen.Cost7.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock7.Visible = False
           MainScreen.Btn_Add7.Visible = False
           MainScreen.Price7.Visible = False
@@ -336,29 +332,29 @@ Module Mod2_MainPage
           MainScreen.Quantity7.Visible = True
           MainScreen.Cost7.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock7.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add7.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add7.BackColor = Color.LightSteelBlue
         End If
       End If
       If i = 8 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock8.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add8.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price8.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity8.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock8.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add8.Text = MainArray(PageID, i, 2)
+        MainScreen.Price8.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity8.Text = MainArray(PageID, i, 4)
         MainScreen.Cost8.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock8.Visible = False
           MainScreen.Btn_Add8.Visible = False
           MainScreen.Price8.Visible = False
@@ -371,12 +367,12 @@ Module Mod2_MainPage
           MainScreen.Quantity8.Visible = True
           MainScreen.Cost8.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock8.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add8.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add8.BackColor = Color.LightSteelBlue
@@ -384,17 +380,17 @@ Module Mod2_MainPage
       End If
 
       If i = 9 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock9.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add9.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price9.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity9.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock9.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add9.Text = MainArray(PageID, i, 2)
+        MainScreen.Price9.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity9.Text = MainArray(PageID, i, 4)
         MainScreen.Cost9.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock9.Visible = False
           MainScreen.Btn_Add9.Visible = False
           MainScreen.Price9.Visible = False
@@ -407,12 +403,12 @@ Module Mod2_MainPage
           MainScreen.Quantity9.Visible = True
           MainScreen.Cost9.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock9.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add9.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add9.BackColor = Color.LightSteelBlue
@@ -420,17 +416,17 @@ Module Mod2_MainPage
       End If
 
       If i = 10 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock10.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add10.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price10.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity10.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock10.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add10.Text = MainArray(PageID, i, 2)
+        MainScreen.Price10.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity10.Text = MainArray(PageID, i, 4)
         MainScreen.Cost10.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock10.Visible = False
           MainScreen.Btn_Add10.Visible = False
           MainScreen.Price10.Visible = False
@@ -443,12 +439,12 @@ Module Mod2_MainPage
           MainScreen.Quantity10.Visible = True
           MainScreen.Cost10.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock10.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add10.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add10.BackColor = Color.LightSteelBlue
@@ -456,17 +452,17 @@ Module Mod2_MainPage
       End If
 
       If i = 11 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock11.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add11.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price11.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity11.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock11.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add11.Text = MainArray(PageID, i, 2)
+        MainScreen.Price11.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity11.Text = MainArray(PageID, i, 4)
         MainScreen.Cost11.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock11.Visible = False
           MainScreen.Btn_Add11.Visible = False
           MainScreen.Price11.Visible = False
@@ -479,12 +475,12 @@ Module Mod2_MainPage
           MainScreen.Quantity11.Visible = True
           MainScreen.Cost11.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock11.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add11.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add11.BackColor = Color.LightSteelBlue
@@ -492,17 +488,17 @@ Module Mod2_MainPage
       End If
 
       If i = 12 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock12.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add12.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price12.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity12.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock12.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add12.Text = MainArray(PageID, i, 2)
+        MainScreen.Price12.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity12.Text = MainArray(PageID, i, 4)
         MainScreen.Cost12.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock12.Visible = False
           MainScreen.Btn_Add12.Visible = False
           MainScreen.Price12.Visible = False
@@ -515,12 +511,12 @@ Module Mod2_MainPage
           MainScreen.Quantity12.Visible = True
           MainScreen.Cost12.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock12.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add12.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add12.BackColor = Color.LightSteelBlue
@@ -528,17 +524,17 @@ Module Mod2_MainPage
       End If
 
       If i = 13 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock13.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add13.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price13.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity13.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock13.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add13.Text = MainArray(PageID, i, 2)
+        MainScreen.Price13.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity13.Text = MainArray(PageID, i, 4)
         MainScreen.Cost13.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock13.Visible = False
           MainScreen.Btn_Add13.Visible = False
           MainScreen.Price13.Visible = False
@@ -551,12 +547,12 @@ Module Mod2_MainPage
           MainScreen.Quantity13.Visible = True
           MainScreen.Cost13.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock13.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add13.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add13.BackColor = Color.LightSteelBlue
@@ -564,17 +560,17 @@ Module Mod2_MainPage
       End If
 
       If i = 14 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock14.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add14.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price14.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity14.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock14.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add14.Text = MainArray(PageID, i, 2)
+        MainScreen.Price14.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity14.Text = MainArray(PageID, i, 4)
         MainScreen.Cost14.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock14.Visible = False
           MainScreen.Btn_Add14.Visible = False
           MainScreen.Price14.Visible = False
@@ -587,12 +583,12 @@ Module Mod2_MainPage
           MainScreen.Quantity14.Visible = True
           MainScreen.Cost14.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock14.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add14.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add14.BackColor = Color.LightSteelBlue
@@ -600,17 +596,17 @@ Module Mod2_MainPage
       End If
 
       If i = 15 Then
-        Decimal.TryParse(MainArray(Page_ie, i, 3), ProductPrice)
-        Decimal.TryParse(MainArray(Page_ie, i, 4), ProductQuantity)
-        MainScreen.Stock15.Text = MainArray(Page_ie, i, 1)
-        MainScreen.Btn_Add15.Text = MainArray(Page_ie, i, 2)
-        MainScreen.Price15.Text = "£" & MainArray(Page_ie, i, 3)
-        MainScreen.Quantity15.Text = MainArray(Page_ie, i, 4)
+        Decimal.TryParse(MainArray(PageID, i, 3), ProductPrice)
+        Decimal.TryParse(MainArray(PageID, i, 4), ProductQuantity)
+        MainScreen.Stock15.Text = MainArray(PageID, i, 1)
+        MainScreen.Btn_Add15.Text = MainArray(PageID, i, 2)
+        MainScreen.Price15.Text = "£" & MainArray(PageID, i, 3)
+        MainScreen.Quantity15.Text = MainArray(PageID, i, 4)
         MainScreen.Cost15.Text = Format(ProductPrice * ProductQuantity, "£0.00")
 
-        MainArray(Page_ie, i, 5) = ProductPrice * ProductQuantity
+        MainArray(PageID, i, 5) = ProductPrice * ProductQuantity
 
-        If MainArray(Page_ie, i, 2) = "" Then
+        If MainArray(PageID, i, 2) = "" Then
           MainScreen.Stock15.Visible = False
           MainScreen.Btn_Add15.Visible = False
           MainScreen.Price15.Visible = False
@@ -623,12 +619,12 @@ Module Mod2_MainPage
           MainScreen.Quantity15.Visible = True
           MainScreen.Cost15.Visible = True
 
-          If MainArray(Page_ie, i, 1) < "0" Then
+          If MainArray(PageID, i, 1) < "0" Then
             MainScreen.Stock15.Visible = False
           End If
         End If
 
-        If MainArray(Page_ie, i, 1) = 0 Then
+        If MainArray(PageID, i, 1) = 0 Then
           MainScreen.Btn_Add15.BackColor = Color.MistyRose
         Else
           MainScreen.Btn_Add15.BackColor = Color.LightSteelBlue
@@ -643,18 +639,18 @@ Module Mod2_MainPage
     ' on screen contribute the line cost stored when they were last shown, or 0 if they have not
     ' been shown since loading.
     For x = 1 To ProdList.Length
-      totalCost_S += MainArray(0, x, 5)
-      totalCost_A += MainArray(1, x, 5)
-      totalCost_M += MainArray(2, x, 5)
+      totalDrinks += MainArray(0, x, 5)
+      totalFood += MainArray(1, x, 5)
+      totalMisc += MainArray(2, x, 5)
     Next
 
     ' Index 0 is drinks, 1 is food and 2 is misc, matching the values PageRequestID returns.
-    MainScreen.TotalDrinks.Text = Format(totalCost_S, "£0.00")
-    MainScreen.TotalFood.Text = Format(totalCost_A, "£0.00")
-    MainScreen.TotalMisc.Text = Format(totalCost_M, "£0.00")
+    MainScreen.TotalDrinks.Text = Format(totalDrinks, "£0.00")
+    MainScreen.TotalFood.Text = Format(totalFood, "£0.00")
+    MainScreen.TotalMisc.Text = Format(totalMisc, "£0.00")
     ' The full total is the sum of the three category totals. For example, £7.50 + £4.00 + £0.00
     ' shows as £11.50.
-    MainScreen.FullTotal.Text = Format(totalCost_S + totalCost_A + totalCost_M, "£0.00")
+    MainScreen.FullTotal.Text = Format(totalDrinks + totalFood + totalMisc, "£0.00")
 
   End Sub
   ''' <summary>
@@ -671,35 +667,35 @@ Module Mod2_MainPage
     End If
   End Function
   ''' <summary>
-  ''' This adds or removes one unit of product a in category page. Column b is the counter being
+  ''' This adds or removes one unit of product in category page. Column is the counter being
   ''' changed, and stock in column 1 always moves the opposite way. That keeps counter plus stock
   ''' constant.
   ''' </summary>
-  Public Sub ChangeQuantity(ByVal page As Integer, ByVal a As Integer, ByVal b As Integer)
+  Public Sub ChangeQuantity(ByVal page As Integer, ByVal product As Integer, ByVal column As Integer)
 
     ' ItemVoid False means add mode, and True means remove one unit.
     If MainScreen.ItemVoid = False Then
 
       ' Adding is refused when stock is 0. The matching row button is shown in MistyRose by
       ' SetUpMainPage.
-      If MainArray(page, a, 1) = 0 Then
+      If MainArray(page, product, 1) = 0 Then
         MsgBox("This item is showing as out of stock", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "OUT OF STOCK")
 
       Else
 
-        MainArray(page, a, b) += 1
-        MainArray(page, a, 1) -= 1
+        MainArray(page, product, column) += 1
+        MainArray(page, product, 1) -= 1
       End If
 
     Else
 
       ' Removing is refused at zero, so the counter never goes below zero through this method.
-      If MainArray(page, a, b) = 0 Then
+      If MainArray(page, product, column) = 0 Then
         MsgBox("You can only remove item if you have at least 1 as the quantity", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "QUANTITY ERROR")
       Else
 
-        MainArray(page, a, b) -= 1
-        MainArray(page, a, 1) += 1
+        MainArray(page, product, column) -= 1
+        MainArray(page, product, 1) += 1
       End If
 
     End If
