@@ -1,7 +1,6 @@
 Imports System.IO
 
 Module Mod1_StartUp
-    Dim i As Integer = 0
     Public ProdCat As String() = New String(2) {"Drinks", "Food", "Misc"}
     Public ProdList As String() = New String(14) {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15"}
     Public MainArray(ProdCat.Length - 1, ProdList.Length, 5) As String
@@ -33,7 +32,6 @@ Module Mod1_StartUp
     Public Function SetUp_FilesFolders() As Boolean
         Dim FileName As String
         Dim Writer As StreamWriter
-        Dim WriterA As StreamWriter
         Dim m As Integer
         Dim n As Integer
 
@@ -58,11 +56,11 @@ Module Mod1_StartUp
                 For n = 0 To ProdList.Length - 1
                     If Not FileFolderExists(CurDir() & "\" & ProdCat(m) & "\" & ProdList(n) & ".txt") Then
                         FileName = CurDir() & "\" & ProdCat(m) & "\" & ProdList(n) & ".txt"
-                        WriterA = New StreamWriter(FileName)
-                        WriterA.WriteLine("Product " & ProdCat(m) & ":" & n)
-                        WriterA.WriteLine(n & ".00")
-                        WriterA.WriteLine("10")
-                        WriterA.Close()
+                        Writer = New StreamWriter(FileName)
+                        Writer.WriteLine("Product " & ProdCat(m) & ":" & n)
+                        Writer.WriteLine(n & ".00")
+                        Writer.WriteLine("10")
+                        Writer.Close()
                     End If
                 Next
             End If
