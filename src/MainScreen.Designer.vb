@@ -22,7 +22,7 @@ Partial Class MainScreen
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Bth_ShutDown = New System.Windows.Forms.Button
+        Me.Btn_ShutDown = New System.Windows.Forms.Button
         Me.HeaderText = New System.Windows.Forms.Label
         Me.VersionText = New System.Windows.Forms.Label
         Me.Btn_Drinks = New System.Windows.Forms.Button
@@ -145,17 +145,17 @@ Partial Class MainScreen
         Me.Btn_AddStock = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Bth_ShutDown
+        'Btn_ShutDown
         '
-        Me.Bth_ShutDown.BackColor = System.Drawing.Color.Salmon
-        Me.Bth_ShutDown.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Bth_ShutDown.Location = New System.Drawing.Point(12, 82)
-        Me.Bth_ShutDown.Name = "Bth_ShutDown"
-        Me.Bth_ShutDown.Size = New System.Drawing.Size(59, 53)
-        Me.Bth_ShutDown.TabIndex = 0
-        Me.Bth_ShutDown.TabStop = False
-        Me.Bth_ShutDown.Text = "Shut Down"
-        Me.Bth_ShutDown.UseVisualStyleBackColor = False
+        Me.Btn_ShutDown.BackColor = System.Drawing.Color.Salmon
+        Me.Btn_ShutDown.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_ShutDown.Location = New System.Drawing.Point(12, 82)
+        Me.Btn_ShutDown.Name = "Btn_ShutDown"
+        Me.Btn_ShutDown.Size = New System.Drawing.Size(59, 53)
+        Me.Btn_ShutDown.TabIndex = 0
+        Me.Btn_ShutDown.TabStop = False
+        Me.Btn_ShutDown.Text = "Shut Down"
+        Me.Btn_ShutDown.UseVisualStyleBackColor = False
         '
         'HeaderText
         '
@@ -1482,7 +1482,7 @@ Partial Class MainScreen
         Me.Controls.Add(Me.Btn_Drinks)
         Me.Controls.Add(Me.VersionText)
         Me.Controls.Add(Me.HeaderText)
-        Me.Controls.Add(Me.Bth_ShutDown)
+        Me.Controls.Add(Me.Btn_ShutDown)
         Me.Controls.Add(Me.ShapeContainer1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "MainScreen"
@@ -1495,7 +1495,7 @@ Partial Class MainScreen
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Bth_ShutDown As System.Windows.Forms.Button
+    Friend WithEvents Btn_ShutDown As System.Windows.Forms.Button
     Friend WithEvents HeaderText As System.Windows.Forms.Label
     Friend WithEvents VersionText As System.Windows.Forms.Label
     Friend WithEvents Btn_Drinks As System.Windows.Forms.Button

@@ -9,8 +9,8 @@ Public Class MainScreen
     Public NBHeader As String = "NightBar"
     Public NBVersion As String = "Version 1.0.0 Beta"
     ''' <summary>
-    ''' This must be exactly "Drinks", "Food" or "Misc" to match the Case labels in SetUpMainPage
-    ''' and PageRequestID. Mon_Increment checks only the first letter "F".
+    ''' This must be exactly "Drinks", "Food" or "Misc" to match PageRequestID, which takes any
+    ''' other name as Drinks.
     ''' </summary>
     Public PageRequest As String = "Drinks"
     Public ItemVoid As Boolean = False
@@ -53,18 +53,18 @@ Public Class MainScreen
             Application.Exit()
         End If
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bth_ShutDown.Click
-        Dim ViewItem As String
-        ' MsgBox returns a MsgBoxResult, and 6 is Yes. Any other answer leaves the till running.
-        ViewItem = MsgBox("Are you sure you want to quit?", MsgBoxStyle.YesNo, "Confirm action")
+    Private Sub Btn_ShutDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_ShutDown.Click
+        Dim AreYouSure As String
+        ' Any answer but Yes leaves the till running.
+        AreYouSure = MsgBox("Are you sure you want to quit?", MsgBoxStyle.YesNo, "Confirm action")
 
         'Ask first so the user dosn't accidently quit.
-        If ViewItem = 6 Then Application.Exit()
+        If AreYouSure = vbYes Then Application.Exit()
     End Sub
 
     ''' <summary>
     ''' All fifteen Add handlers differ only in the row number 1-15, which is passed with the page's
-    ''' base ID (1000, 2000 or 3000). SetUpMainPage then redraws the page.
+    ''' index (0, 1 or 2) and the quantity column 4. SetUpMainPage then redraws the page.
     ''' </summary>
     Private Sub Btn_Add1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Add1.Click
         ChangeQuantity(PageRequestID(PageRequest), 1, 4)
@@ -142,8 +142,7 @@ Public Class MainScreen
         SetUpMainPage(PageRequest)
     End Sub
     ''' <summary>
-    ''' This follows the same sequence as Drinks. "Food" also switches Mon_Increment to rows 30-44,
-    ''' because it starts with "F".
+    ''' This follows the same sequence as Drinks.
     ''' </summary>
     Private Sub Btn_Food_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Food.Click
         'Set up the page type/request so that the application will display the correct products
@@ -167,8 +166,7 @@ Public Class MainScreen
     End Sub
 
     ''' <summary>
-    ''' Only the current page's IDs, from the base to the base plus 14, are passed to SetQuantity.
-    ''' The other two pages are left as they are.
+    ''' After a Yes, clearing reloads all three pages from their files and redraws the page shown.
     ''' </summary>
     Private Sub Btn_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Clear.Click
         'Start  by reseting the screen prices and quantities arrays

@@ -142,7 +142,7 @@ Public Class MainScreenTests
                 Dim screen As MainScreen = Till.Start()
 
                 Till.Answers.Enqueue("No")
-                screen.Bth_ShutDown.PerformClick()
+                screen.Btn_ShutDown.PerformClick()
                 Assert.Equal("Confirm action: Are you sure you want to quit?", Till.Shown.Last())
                 Assert.True(screen.Visible)
                 Assert.False(screen.IsDisposed)
